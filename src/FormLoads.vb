@@ -161,9 +161,10 @@ Public Class FormLoads
                 Loadd(LOADMISC(1), I, 1) = Loadd(LOADMISC(1), 13, 1)
             Next
         End If
-        ' updateDataGridView1 ends with FreezeChanges = 0, so the clearing below does run the
-        ' change handlers.
+        ' updateDataGridView1 ends with FreezeChanges = 0, so the form is frozen again before the
+        ' inputs are cleared; the TextBox4 handler would otherwise empty the monthly summary.
         updateDataGridView1()
+        FreezeChanges = 1
         TextBox1.Text = ""
         TextBox2.Text = ""
         TextBox3.Text = ""
@@ -201,10 +202,10 @@ Public Class FormLoads
             Case 2
                 DataGridView20.Show()
                 updateDataGridView2()
-                Label14.Text = "Calculated Darkness Hours"
+                Label14.Text = "Calculated Daylight Hours"
                 TextBox4.Text = "Auto"
             Case 4
-                Label14.Text = "Calculated Daylight Hours"
+                Label14.Text = "Calculated Darkness Hours"
                 DataGridView20.Show()
                 updateDataGridView2()
                 TextBox4.Text = "Auto"
@@ -332,17 +333,16 @@ Public Class FormLoads
                         Loadd(QTY, J, 2) = Loadd(QTY, 13, 2) * (24 - sunrise_set(J, 0))
                         Loadd(0, J, 3) = Loadd(0, J, 3) + Loadd(QTY, J, 3)
                         Loadd(0, J, 2) = Loadd(0, J, 2) + Loadd(QTY, J, 2)
-                        ' The sunrise hour gets only its daylit fraction of the amps, the full
-                        ' hours between get full amps, and the slot after the sunset hour gets the
-                        ' same fraction.
+                        ' The sunrise and sunset hours get only their daylit fraction of the amps,
+                        ' and the full hours between get full amps.
                         Loadd(11, J, sunrise_set(J, 1) + 4) = Loadd(11, J, sunrise_set(J, 1) + 4) + ((sunrise_set(J, 2)) * Loadd(QTY, 13, 3))
                         Loadd(QTY, J, sunrise_set(J, 1) + 4) = sunrise_set(J, 2) * Loadd(QTY, 13, 3)
-                        For K = sunrise_set(J, 3) To sunrise_set(J, 4)
+                        For K = sunrise_set(J, 3) To sunrise_set(J, 4) - 1
                             Loadd(11, J, K + 4) = Loadd(11, J, K + 4) + Loadd(QTY, 13, 3)
                             Loadd(QTY, J, K + 4) = Loadd(QTY, 13, 3)
                         Next
-                        Loadd(11, J, sunrise_set(J, 4) + 1 + 4) = Loadd(11, J, sunrise_set(J, 4) + 1 + 4) + (sunrise_set(J, 2) * Loadd(QTY, 13, 3))
-                        Loadd(QTY, J, sunrise_set(J, 4) + 1 + 4) = sunrise_set(J, 2) * Loadd(QTY, 13, 3)
+                        Loadd(11, J, sunrise_set(J, 4) + 4) = Loadd(11, J, sunrise_set(J, 4) + 4) + (sunrise_set(J, 5) * Loadd(QTY, 13, 3))
+                        Loadd(QTY, J, sunrise_set(J, 4) + 4) = sunrise_set(J, 5) * Loadd(QTY, 13, 3)
 
                     Next J
 
@@ -363,12 +363,12 @@ Public Class FormLoads
                         Loadd(0, J, 2) = Loadd(0, J, 2) + Loadd(QTY, J, 2)
                         Loadd(11, J, sunrise_set(J, 1) + 4) = Loadd(11, J, sunrise_set(J, 1) + 4) + ((sunrise_set(J, 2) * Loadd(QTY, 13, 3)) * Hr_Fract)
                         Loadd(QTY, J, sunrise_set(J, 1) + 4) = (sunrise_set(J, 2) * Loadd(QTY, 13, 3)) * Hr_Fract
-                        For K = sunrise_set(J, 3) To sunrise_set(J, 4)
+                        For K = sunrise_set(J, 3) To sunrise_set(J, 4) - 1
                             Loadd(11, J, K + 4) = Loadd(11, J, K + 4) + (Loadd(QTY, 13, 3) * Hr_Fract)
                             Loadd(QTY, J, K + 4) = Loadd(QTY, 13, 3) * Hr_Fract
                         Next
-                        Loadd(11, J, sunrise_set(J, 4) + 1 + 4) = Loadd(11, J, sunrise_set(J, 4) + 1 + 4) + (Loadd(QTY, 13, 3) * Hr_Fract)
-                        Loadd(QTY, J, sunrise_set(J, 4) + 1 + 4) = Loadd(QTY, 13, 3) * Hr_Fract
+                        Loadd(11, J, sunrise_set(J, 4) + 4) = Loadd(11, J, sunrise_set(J, 4) + 4) + (sunrise_set(J, 5) * Loadd(QTY, 13, 3) * Hr_Fract)
+                        Loadd(QTY, J, sunrise_set(J, 4) + 4) = sunrise_set(J, 5) * Loadd(QTY, 13, 3) * Hr_Fract
                     Next J
                 Case 4 'NIGHTIME AUTO
                     For J = 1 To 12
@@ -663,16 +663,16 @@ Public Class FormLoads
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        ' TMODUL keeps the Form1 module values 1 to 12, Series in 21, Parallel in 22 and FACT14 in
-        ' 13 so they can be restored after the test run.
+        ' TMODUL keeps the Form1 module values 1 to 17, Series in 21, Parallel in 22 and FACT14 in
+        ' 18 so they can be restored after the test run.
         Dim TMODUL(22)
         Dim IRNR(12, 3)
-        For I = 1 To 12
+        For I = 1 To 17
             TMODUL(I) = Form1.Modul(I)
         Next
         TMODUL(21) = Form1.Series
         TMODUL(22) = Form1.Parallel
-        TMODUL(13) = Form1.FACT14
+        TMODUL(18) = Form1.FACT14
         Form1.Modul(3) = 1
         Form1.Modul(6) = 21.6
         Form1.Modul(5) = 17.3
@@ -697,12 +697,12 @@ Public Class FormLoads
             IRNR(I, 1) = Form1.Irrad(I, 25, 3)
         Next I
         'USE PURE NORTH
-        For I = 1 To 12
+        For I = 1 To 17
             Form1.Modul(I) = TMODUL(I)
         Next
         Form1.Series = TMODUL(21)
         Form1.Parallel = TMODUL(22)
-        Form1.FACT14 = TMODUL(13)
+        Form1.FACT14 = TMODUL(18)
         Form1.METGEN()
         Form1.ARRAYOUT()
         'DETERMINE AMOUNT OF ARRAY NEEDED AT NORTH POSITION TO SUPPLY AVERAGE DAY
