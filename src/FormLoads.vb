@@ -217,9 +217,9 @@ Public Class FormLoads
     Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
         If FreezeChanges = 1 Then Exit Sub
         If ComboBox4.Text = "DC" Then
-            LoadName(LOADMISC(1), 2) = "DC"
+            LoadName(LOADMISC(1) + 1, 2) = "DC"
         Else
-            LoadName(LOADMISC(1), 2) = "AC"
+            LoadName(LOADMISC(1) + 1, 2) = "AC"
         End If
 
     End Sub

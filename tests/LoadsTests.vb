@@ -35,6 +35,9 @@ Public Class LoadsTests
             Assert.That(Cell(F.Form1.DataGridView1, M - 1, 3), [Is].EqualTo("12.0"))
         Next
         Assert.That(F.FormLoads.TextBox1.Text & F.FormLoads.TextBox2.Text & F.FormLoads.TextBox4.Text, [Is].Empty)
+        ' Picking AC for the next load leaves the type of the load added before it alone.
+        AddLoad("Fridge", "1", "6", 1, 1)
+        Assert.That(Cell(Grid, 0, 8) & " " & Cell(Grid, 1, 8), [Is].EqualTo("DC AC"))
     End Sub
 
     <Test> Sub AmpsAndWattsConvertIntoEachOther()
