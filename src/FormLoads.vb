@@ -564,7 +564,7 @@ Public Class FormLoads
         TextBox10.Hide()
         Dim YY As Integer, N As Integer
         YY = Val(RowClick)
-        Debugger.Break()
+        If Debugger.IsAttached Then Debugger.Break()
         LoadName(YY, 1) = ""
         LoadName(YY, 2) = ""
         LoadName(YY, 3) = ""
