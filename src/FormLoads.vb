@@ -67,11 +67,11 @@ Public Class FormLoads
             'DECLINATION
             Dec = Math.Asin(ARG)
             ' This is the cosine of the sunset hour angle. A magnitude above 1 means the sun
-            ' neither sets nor rises that day.
+            ' neither sets nor rises that day: below -1 it stays up, above 1 it stays down.
             CO = -Math.Tan(C * Tlat) * Math.Tan(Dec)
             If (1 - (CO * CO)) < 0 Then
-                SunSet = 24
-                Rise = 0
+                SunSet = If(CO < 0, 12, 0)
+                Rise = 12 - SunSet
             Else
                 ' This is acos(CO) in degrees, and 15 degrees per hour turns it into hours from
                 ' noon to sunset. Example: CO = 0 gives WS = 90, SunSet = 6, Rise = 6 and DAY =

@@ -58,7 +58,7 @@ Public Class LoadsTests
         End With
     End Sub
 
-    <Test> Sub DaylightAndDarknessHoursAtTheEquatorAndAt40North()
+    <Test> Sub DaylightAndDarknessHoursAtTheEquatorAt40NorthAndPastThePolarCircle()
         F.FormLoads.ComboBox3.SelectedIndex = 1
         Dim Hours = F.FormLoads.DataGridView20
         Assert.That(F.FormLoads.Label14.Text, [Is].EqualTo("Calculated Daylight Hours"))
@@ -78,6 +78,15 @@ Public Class LoadsTests
         For M = 1 To 12
             Assert.That(Cell(F.FormLoads.DataGridView20, M, 1), [Is].EqualTo("12"))
         Next
+
+        ' At 70 degrees North the sun stays up in June and down in December.
+        Fresh()
+        F.Form1.TextBox1.Text = "70"
+        F.Form1.Button2.PerformClick()
+        F.FormLoads.ComboBox3.SelectedIndex = 1
+        Assert.That(Val(Cell(F.FormLoads.DataGridView20, 6, 1)) & " " & Val(Cell(F.FormLoads.DataGridView20, 12, 1)), [Is].EqualTo("24 0"))
+        AddLoad("Pole light", "1", "", 2)
+        Assert.That(FormLoads.Loadd(1, 6, 3) & " " & FormLoads.Loadd(1, 12, 3), [Is].EqualTo("24 0"))
     End Sub
 
     <Test> Sub EveryProfileSpreadsItsAmpHoursOverTheRightHours()
