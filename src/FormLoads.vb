@@ -480,6 +480,8 @@ Public Class FormLoads
 
             DataGridView1.Rows.Add(New Object() {ClickedRow(1), ClickedRow(2), ClickedRow(3), ClickedRow(4), ClickedRow(5), ClickedRow(6), ClickedRow(7), ClickedRow(8), ClickedRow(9)})
         Next 'QTY
+        ' Load numbers run 1 to 10, so Add Load waits while ten loads are listed.
+        Button2.Enabled = LOADMISC(1) < 10
         Panel1.BringToFront()
         Label14.BringToFront()
         Label14.Show()

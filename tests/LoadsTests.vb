@@ -40,6 +40,19 @@ Public Class LoadsTests
         Assert.That(Cell(Grid, 0, 8) & " " & Cell(Grid, 1, 8), [Is].EqualTo("DC AC"))
     End Sub
 
+    <Test> Sub AddLoadWaitsWhileTenLoadsAreListed()
+        For N = 1 To 10
+            AddLoad("Load " & N, "1", "1", 1)
+        Next
+        Assert.That(F.FormLoads.Button2.Enabled, [Is].False)
+        AddLoad("Load 11", "1", "1", 1)
+        Assert.That(F.FormLoads.DataGridView1.Rows.Count, [Is].EqualTo(11))
+        Assert.That(FormLoads.Loadd(0, 1, 3), [Is].EqualTo(10))
+        ClickCell(F.FormLoads.DataGridView1, 1, 9)
+        F.FormLoads.Button4.PerformClick()
+        Assert.That(F.FormLoads.Button2.Enabled)
+    End Sub
+
     <Test> Sub AmpsAndWattsConvertIntoEachOther()
         With F.FormLoads
             .TextBox2.Text = "2"
