@@ -531,7 +531,7 @@ Public Class FormLoads
         Button4.Hide()
         TextBox10.Hide()
         Dim K As Integer
-        ' The grid row index + 1 is the load number.
+        ' RowClick holds the load number of the clicked row.
         K = Val(RowClick)
         ' The form is frozen so filling the inputs does not recompute watts from amps or redraw
         ' the hours grid.
@@ -655,8 +655,10 @@ Public Class FormLoads
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        ' Grid rows are 0-based and load slots are 1-based.
-        RowClick = e.RowIndex + 1
+        ' A header and the blank last row hold no load, and a header click can sort the rows, so
+        ' the load number is read from the row's Load # cell.
+        If e.RowIndex < 0 Or e.RowIndex >= LOADMISC(1) Then Exit Sub
+        RowClick = DataGridView1.Rows(e.RowIndex).Cells(0).Value
         Button3.Show()
         Button4.Show()
         TextBox10.Show()

@@ -140,7 +140,9 @@ Public Class LoadsTests
         AddLoad("Lights", "2", "6", 1)
         AddLoad("Radio", "1", "4", 1)
         With F.FormLoads
-            ClickCell(.DataGridView1, 1, 0)
+            ' A header click sorts the rows: Lights, load 1, is now the second row.
+            .DataGridView1.Sort(.DataGridView1.Columns(0), ComponentModel.ListSortDirection.Descending)
+            ClickCell(.DataGridView1, 1, 1)
             Assert.That(.TextBox10.Text, [Is].EqualTo("<Load 1 Selected>"))
             .Button3.PerformClick()
             Assert.That(.TextBox1.Text, [Is].EqualTo("Lights"))
@@ -160,6 +162,9 @@ Public Class LoadsTests
         AddLoad("Radio", "1", "4", 1)
         With F.FormLoads
             ClickCell(.DataGridView1, 1, 0)
+            ' The blank last row holds no load: the selection stays.
+            ClickCell(.DataGridView1, 1, 2)
+            Assert.That(.TextBox10.Text, [Is].EqualTo("<Load 1 Selected>"))
             .Button4.PerformClick()
             Assert.That(.DataGridView1.Rows.Count, [Is].EqualTo(2))
             Assert.That(Cell(.DataGridView1, 0, 0) & " " & Cell(.DataGridView1, 0, 1), [Is].EqualTo("1 Radio"))
