@@ -26,6 +26,7 @@ Public Class FormOpt
 
         Dim var(10) As String
         Label8.Text = "Calculating"
+        Label8.Refresh()
         ' Slots 1 to 12 keep the monthly values; slot 0 keeps the azimuth.
         For j As Integer = 1 To 12
             Temp_Save(j) = Form1.Irrad(j, 0, 0)
