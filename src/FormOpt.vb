@@ -1,7 +1,7 @@
 Public Class FormOpt
     Dim Values_vs_Orient(10, 10, 4) As Single
     Dim MaxVal(2, 2) As Single
-    Dim Temp_Save(12) As Integer
+    Dim Temp_Save(12) As Single
     Dim Min_Tilt, Tilt_Step, Max_Tilt As Integer
     Dim Min_AZ, AZ_Step, Max_Az As Integer
 
@@ -91,6 +91,9 @@ Public Class FormOpt
             Form1.Irrad(j, 0, 0) = Temp_Save(j)
         Next
         Form1.AZIMUTH = Temp_Save(0)
+        ' The sweep left the last cell's results in Irrad, so the user's are worked out again.
+        Form1.METGEN()
+        Form1.ARRAYOUT()
 
         Dim yyy As Integer = Int(MaxVal(1, 2))
         Dim xxx As Integer = Int(MaxVal(1, 1))

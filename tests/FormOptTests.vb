@@ -4,6 +4,7 @@ Public Class FormOptTests
     <SetUp> Sub Start()
         Fresh()
         F.Form1.ComboBox1.SelectedIndex = 2
+        F.Form1.TextBox2.Text = "32.5"
         F.Form1.Button1.PerformClick()
         F.Form1.Button3.PerformClick()
         Assert.That(F.FormOpt.Visible And Not F.Form1.Visible)
@@ -20,6 +21,7 @@ Public Class FormOptTests
 
     <Test> Sub UpdateTablesGivesEnergyAndValueForEachTiltAndAzimuthAndMarksTheBest()
         Dim Opt = F.FormOpt
+        Dim Sun = Form1.Irrad(6, 9, 1)
         Opt.Button1.PerformClick()
         Assert.That(Cell(Opt.DataGridView1, 0, 1) & " " & Cell(Opt.DataGridView1, 0, 10), [Is].EqualTo("15 -75"))
         Assert.That(Cell(Opt.DataGridView1, 1, 0) & " " & Cell(Opt.DataGridView1, 10, 0), [Is].EqualTo("0 45"))
@@ -32,7 +34,9 @@ Public Class FormOptTests
         Assert.That(Val(Cell(Opt.DataGridView1, Best.Y, Best.X)), [Is].EqualTo(Most))
         Assert.That(Best.X, [Is].EqualTo(2))
         Assert.That(Green(Opt.DataGridView2), [Is].EqualTo(Best))
-        Assert.That(Form1.Irrad(7, 0, 0) & " " & Form1.AZIMUTH, [Is].EqualTo("40 0"))
+        ' The user's tilt and azimuth, and what Form1 worked out for them, are back.
+        Assert.That(Form1.Irrad(7, 0, 0) & " " & Form1.AZIMUTH, [Is].EqualTo("32.5 0"))
+        Assert.That(Form1.Irrad(6, 9, 1), [Is].EqualTo(Sun))
         ' The cell for tilt 45, azimuth -75 is what Form1 works out there.
         For M = 1 To 12
             Form1.Irrad(M, 0, 0) = 45
