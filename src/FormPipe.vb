@@ -130,7 +130,7 @@ Partial Public Class FormPipe
                         If Pipes(Jcount, Icount) = "" Then
                             PipeArray1(Icount) = Pipes(Jcount, Icount)
                         Else
-                            PipeArray1(Icount) = Str(Val(Pipes(Jcount, Icount) * 25.4))
+                            PipeArray1(Icount) = Format(Val(Pipes(Jcount, Icount) * 25.4), "####.##")
                         End If
                     Next
                     DataGridView1.Rows.Add(Pipes(Jcount, 1), PipeArray1(2), PipeArray1(3), PipeArray1(4), PipeArray1(5), PipeArray1(6), PipeArray1(7), PipeArray1(8), PipeArray1(9), PipeArray1(10))
@@ -169,7 +169,7 @@ Partial Public Class FormPipe
                         If Pipes(Jcount, Icount) = "" Then
                             PipeArray1(Icount) = Pipes(Jcount, Icount)
                         Else
-                            PipeArray1(Icount) = Str(Val(Pipes(Jcount, Icount) * 25.4))
+                            PipeArray1(Icount) = Format(Val(Pipes(Jcount, Icount) * 25.4), "####.##")
                         End If
                     Next
                     DataGridView4.Rows.Add(Pipes(Jcount, 1), PipeArray1(2), PipeArray1(3), PipeArray1(4), PipeArray1(5), PipeArray1(6), PipeArray1(7), PipeArray1(8), PipeArray1(9), PipeArray1(10))
