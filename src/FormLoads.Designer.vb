@@ -40,8 +40,8 @@ Partial Class FormLoads
         Me.Hours = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Amps = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Watts = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.Whr_day = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.AH_day = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Whr_day = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Profile = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Type = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
@@ -107,7 +107,7 @@ Partial Class FormLoads
         '
         Me.DataGridView1.BackgroundColor = System.Drawing.SystemColors.Control
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.LoadNum, Me.Description, Me.Hours, Me.Amps, Me.Watts, Me.Whr_day, Me.AH_day, Me.Profile, Me.Type})
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.LoadNum, Me.Description, Me.Hours, Me.Amps, Me.Watts, Me.AH_day, Me.Whr_day, Me.Profile, Me.Type})
         Me.DataGridView1.Location = New System.Drawing.Point(12, 73)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.RowHeadersVisible = False
@@ -152,21 +152,21 @@ Partial Class FormLoads
         Me.Watts.Name = "Watts"
         Me.Watts.Width = 40
         '
-        'Whr_day
-        '
-        DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopRight
-        Me.Whr_day.DefaultCellStyle = DataGridViewCellStyle5
-        Me.Whr_day.HeaderText = "A-Hr/day"
-        Me.Whr_day.Name = "Whr_day"
-        Me.Whr_day.Width = 55
-        '
         'AH_day
         '
-        DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopRight
-        Me.AH_day.DefaultCellStyle = DataGridViewCellStyle6
-        Me.AH_day.HeaderText = "W-Hr/day"
+        DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopRight
+        Me.AH_day.DefaultCellStyle = DataGridViewCellStyle5
+        Me.AH_day.HeaderText = "A-Hr/day"
         Me.AH_day.Name = "AH_day"
         Me.AH_day.Width = 55
+        '
+        'Whr_day
+        '
+        DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopRight
+        Me.Whr_day.DefaultCellStyle = DataGridViewCellStyle6
+        Me.Whr_day.HeaderText = "W-Hr/day"
+        Me.Whr_day.Name = "Whr_day"
+        Me.Whr_day.Width = 55
         '
         'Profile
         '
@@ -674,8 +674,8 @@ Partial Class FormLoads
     Friend WithEvents Hours As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Amps As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Watts As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents Whr_day As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents AH_day As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Whr_day As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Profile As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Type As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents TextBox5 As System.Windows.Forms.TextBox

@@ -284,8 +284,7 @@ Public Class FormLoads
     Sub updateDataGridView1()
         Dim QTY As Integer, PROF As Integer, DayTotal As String
 
-        ' ClickedRow(1..9) fills the grid columns in order. (6) lands under the 'A-Hr/day' header
-        ' and (7) under 'W-Hr/day', although their column names read the other way round.
+        ' ClickedRow(1..9) fills the grid columns in order: (6) the A-Hr/day and (7) the W-Hr/day.
         Dim ClickedRow(12) As String
         DataGridView1.Rows.Clear()
         ' All totals and hourly values are rebuilt from the month-13 inputs on every call.
