@@ -284,8 +284,8 @@ Public Class FormLoads
     Sub updateDataGridView1()
         Dim QTY As Integer, PROF As Integer, DayTotal As String
 
-        ' ClickedRow(1..9) fills the grid columns in order: (6) the A-Hr/day and (7) the W-Hr/day.
-        Dim ClickedRow(12) As String
+        ' RowCells(1..9) fills the grid columns in order: (6) the A-Hr/day and (7) the W-Hr/day.
+        Dim RowCells(12) As String
         DataGridView1.Rows.Clear()
         ' All totals and hourly values are rebuilt from the month-13 inputs on every call.
         For I = 1 To 12
@@ -422,12 +422,12 @@ Public Class FormLoads
                     Next J
             End Select
             '-----------------------------------------------
-            ClickedRow(1) = QTY
-            ClickedRow(2) = LoadName(QTY, 1)
-            ClickedRow(4) = Format(Loadd(QTY, 13, 3), "###.#")
-            ClickedRow(5) = Format(Loadd(QTY, 13, 2), "#####")
-            ClickedRow(8) = Loadd(QTY, 13, 4)
-            ClickedRow(9) = LoadName(QTY, 2)
+            RowCells(1) = QTY
+            RowCells(2) = LoadName(QTY, 1)
+            RowCells(4) = Format(Loadd(QTY, 13, 3), "###.#")
+            RowCells(5) = Format(Loadd(QTY, 13, 2), "#####")
+            RowCells(8) = Loadd(QTY, 13, 4)
+            RowCells(9) = LoadName(QTY, 2)
             ' Fixed-hour loads show their hours and daily totals. Auto and manual loads show
             ' 'Auto' or 'Specified' because their totals change by month.
             Select Case PROF
@@ -435,49 +435,49 @@ Public Class FormLoads
                     'SPREAD EVENLY OVER PERIOD
                     If LCase(LoadName(QTY, 3)) = "m" Then
                         'variables
-                        ClickedRow(3) = "Specified"
-                        ClickedRow(6) = "Varies"
-                        ClickedRow(7) = "Varies"
+                        RowCells(3) = "Specified"
+                        RowCells(6) = "Varies"
+                        RowCells(7) = "Varies"
                     Else
                         'use amps on load cmd
-                        ClickedRow(3) = Format(Loadd(QTY, 13, 1), "##.##")
-                        ClickedRow(7) = Format(Loadd(QTY, 13, 2) * Loadd(QTY, 13, 1), "####")
-                        ClickedRow(6) = Format(Loadd(QTY, 13, 3) * Loadd(QTY, 13, 1), "####")
+                        RowCells(3) = Format(Loadd(QTY, 13, 1), "##.##")
+                        RowCells(7) = Format(Loadd(QTY, 13, 2) * Loadd(QTY, 13, 1), "####")
+                        RowCells(6) = Format(Loadd(QTY, 13, 3) * Loadd(QTY, 13, 1), "####")
                     End If
 
                 Case 2
-                    ClickedRow(3) = "Auto"
-                    ClickedRow(6) = "Varies"
-                    ClickedRow(7) = "Varies"
+                    RowCells(3) = "Auto"
+                    RowCells(6) = "Varies"
+                    RowCells(7) = "Varies"
 
                 Case 3 'DAYTIME ONLY, hours should be specified for each month
                     If LCase(LoadName(QTY, 3)) = "m" Then
-                        ClickedRow(3) = "Specified"
-                        ClickedRow(6) = "Varies"
-                        ClickedRow(7) = "Varies"
+                        RowCells(3) = "Specified"
+                        RowCells(6) = "Varies"
+                        RowCells(7) = "Varies"
                     Else
                         'LOADS
-                        ClickedRow(3) = Format(Loadd(QTY, 13, 1), "##.##")
-                        ClickedRow(7) = Format(Loadd(QTY, 13, 2) * Loadd(QTY, 13, 1), "####")
-                        ClickedRow(6) = Format(Loadd(QTY, 13, 3) * Loadd(QTY, 13, 1), "####")
+                        RowCells(3) = Format(Loadd(QTY, 13, 1), "##.##")
+                        RowCells(7) = Format(Loadd(QTY, 13, 2) * Loadd(QTY, 13, 1), "####")
+                        RowCells(6) = Format(Loadd(QTY, 13, 3) * Loadd(QTY, 13, 1), "####")
                     End If
                 Case 4
-                    ClickedRow(3) = "Auto"
-                    ClickedRow(6) = "Varies"
-                    ClickedRow(7) = "Varies"
+                    RowCells(3) = "Auto"
+                    RowCells(6) = "Varies"
+                    RowCells(7) = "Varies"
                 Case 5
                     If LCase(LoadName(QTY, 3)) = "m" Then
-                        ClickedRow(3) = "Specified"
+                        RowCells(3) = "Specified"
                     Else
-                        ClickedRow(3) = Format(Loadd(QTY, 13, 1), "##.##")
+                        RowCells(3) = Format(Loadd(QTY, 13, 1), "##.##")
                     End If
 
-                    ClickedRow(6) = "Varies"
-                    ClickedRow(7) = "Varies"
+                    RowCells(6) = "Varies"
+                    RowCells(7) = "Varies"
 
             End Select
 
-            DataGridView1.Rows.Add(New Object() {ClickedRow(1), ClickedRow(2), ClickedRow(3), ClickedRow(4), ClickedRow(5), ClickedRow(6), ClickedRow(7), ClickedRow(8), ClickedRow(9)})
+            DataGridView1.Rows.Add(New Object() {RowCells(1), RowCells(2), RowCells(3), RowCells(4), RowCells(5), RowCells(6), RowCells(7), RowCells(8), RowCells(9)})
         Next 'QTY
         ' Load numbers run 1 to 10, so Add Load waits while ten loads are listed.
         Button2.Enabled = LOADMISC(1) < 10
@@ -653,7 +653,7 @@ Public Class FormLoads
 
     End Sub
 
-    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+    Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         ' A header and the blank last row hold no load, and a header click can sort the rows, so
         ' the load number is read from the row's Load # cell.
         If e.RowIndex < 0 Or e.RowIndex >= LOADMISC(1) Then Exit Sub
