@@ -151,8 +151,7 @@ Public Class FormLoads
         If LCase(LoadName(LOADMISC(1), 3)) = "m" Then
             DataGridView1.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
             For I = 1 To 12
-                Dim X As Object = DataGridView20.Rows.Item(I).Cells.Item(1).Value
-                Loadd(LOADMISC(1), I, 1) = Val(X)
+                Loadd(LOADMISC(1), I, 1) = Val(DataGridView20.Rows.Item(I).Cells.Item(1).Value)
             Next
         Else
             ' Non-manual hours are copied to every month so the per-month loops can read
@@ -231,8 +230,7 @@ Public Class FormLoads
 
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
         If FreezeChanges = 1 Then Exit Sub
-        Dim NUM As String = TextBox2.Text, LASTCHAR As String
-        LASTCHAR = Microsoft.VisualBasic.Right(NUM, 1)
+        Dim LASTCHAR As String = Microsoft.VisualBasic.Right(TextBox2.Text, 1)
         ' A trailing '.' means the number is still being typed, so nothing is converted until a
         ' digit follows.
         If LASTCHAR = "." Then Exit Sub
@@ -251,8 +249,7 @@ Public Class FormLoads
 
     Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
         If FreezeChanges = 1 Then Exit Sub
-        Dim NUM As String = TextBox3.Text, LASTCHAR As String
-        LASTCHAR = Microsoft.VisualBasic.Right(NUM, 1)
+        Dim LASTCHAR As String = Microsoft.VisualBasic.Right(TextBox3.Text, 1)
         If LASTCHAR = "." Then Exit Sub
 
         FreezeChanges = 1
@@ -374,8 +371,8 @@ Public Class FormLoads
                         ' The load runs for all dark hours: the hours before the sunrise hour, the
                         ' dark part of the sunrise and sunset hours, and from the first full dark
                         ' hour to 24.
-                        Loadd(QTY, J, 3) = Loadd(QTY, 13, 3) * ((sunrise_set(J, 0)))
-                        Loadd(QTY, J, 2) = Loadd(QTY, 13, 2) * ((sunrise_set(J, 0)))
+                        Loadd(QTY, J, 3) = Loadd(QTY, 13, 3) * sunrise_set(J, 0)
+                        Loadd(QTY, J, 2) = Loadd(QTY, 13, 2) * sunrise_set(J, 0)
                         Loadd(0, J, 3) = Loadd(0, J, 3) + Loadd(QTY, J, 3)
                         Loadd(0, J, 2) = Loadd(0, J, 2) + Loadd(QTY, J, 2)
                         For K = 1 To sunrise_set(J, 1) - 1
@@ -613,7 +610,7 @@ Public Class FormLoads
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Dim K As Integer, Y As Object
+        Dim K As Integer
         K = Val(RowClick)
         LoadName(K, 1) = TextBox1.Text
         LoadName(K, 2) = ComboBox4.Text
@@ -628,8 +625,7 @@ Public Class FormLoads
         If LCase(LoadName(K, 3)) = "m" Then
             DataGridView1.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
             For I = 1 To 12
-                Y = DataGridView20.Rows.Item(I).Cells.Item(1).Value
-                Loadd(K, I, 1) = Val(Y)
+                Loadd(K, I, 1) = Val(DataGridView20.Rows.Item(I).Cells.Item(1).Value)
             Next I
 
         Else
