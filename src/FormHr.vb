@@ -23,9 +23,9 @@ Partial Public Class FormHr
     Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
 
     Public Sub updateDataGridView1()
-        ' REV holds one hour's twelve monthly strings, indexed 1–12 (slot 0 is unused), and is
-        ' overwritten for each grid.
-        Dim I1 As Integer, I2 As Integer, I3 As Integer, I4 As Integer, I5 As Integer, I6 As Integer, I7 As Integer, REV(12) As String
+        ' MonthText holds one hour's twelve monthly strings, indexed 1–12 (slot 0 is unused), and
+        ' is overwritten for each grid.
+        Dim HR As Integer, M As Integer, MonthText(12) As String
         ' Every grid is emptied first so that calling this again replaces the rows instead of
         ' appending a second copy.
         DataGridView1.Rows.Clear()
@@ -38,8 +38,8 @@ Partial Public Class FormHr
         DataGridView8.Rows.Clear()
         ' Only hours 4 through 20 are listed, giving 17 rows per grid; the first cell of each row
         ' is the hour number.
-        For I1 = 4 To 20
-            DataGridView1.Rows.Add(I1, Form1.Irrad(1, I1, 1), Form1.Irrad(2, I1, 1), Form1.Irrad(3, I1, 1), Form1.Irrad(4, I1, 1), Form1.Irrad(5, I1, 1), Form1.Irrad(6, I1, 1), Form1.Irrad(7, I1, 1), Form1.Irrad(8, I1, 1), Form1.Irrad(9, I1, 1), Form1.Irrad(10, I1, 1), Form1.Irrad(11, I1, 1), Form1.Irrad(12, I1, 1))
+        For HR = 4 To 20
+            DataGridView1.Rows.Add(HR, Form1.Irrad(1, HR, 1), Form1.Irrad(2, HR, 1), Form1.Irrad(3, HR, 1), Form1.Irrad(4, HR, 1), Form1.Irrad(5, HR, 1), Form1.Irrad(6, HR, 1), Form1.Irrad(7, HR, 1), Form1.Irrad(8, HR, 1), Form1.Irrad(9, HR, 1), Form1.Irrad(10, HR, 1), Form1.Irrad(11, HR, 1), Form1.Irrad(12, HR, 1))
             ' The switch reads Form1.TypeSystem1, not the shared TypeSystem1 on this form. Any
             ' value other than 1, 3, 4 or 5 adds no rows to grids 2 and 5–7, and the tab captions
             ' stay as they were.
@@ -49,58 +49,58 @@ Partial Public Class FormHr
                     TabPage5.Text = "Load" : TextBox5.Text = "Amps"
                     TabPage6.Text = "-"
                     TabPage7.Text = "-" : TabPage8.Text = "-" : TextBox2.Text = ""
-                    For I2 = 1 To 12
-                        REV(I2) = Format(Form1.Irrad(I2, I1, 3), "####.##")
+                    For M = 1 To 12
+                        MonthText(M) = Format(Form1.Irrad(M, HR, 3), "####.##")
                     Next
-                    DataGridView2.Rows.Add(I1, REV(1), REV(2), REV(3), REV(4), REV(5), REV(6), REV(7), REV(8), REV(9), REV(10), REV(11), REV(12))
-                    For I3 = 1 To 12
+                    DataGridView2.Rows.Add(HR, MonthText(1), MonthText(2), MonthText(3), MonthText(4), MonthText(5), MonthText(6), MonthText(7), MonthText(8), MonthText(9), MonthText(10), MonthText(11), MonthText(12))
+                    For M = 1 To 12
                         ' The load table's third index is the hour shifted by 4, so hour 4 reads
                         ' slot 8 and hour 20 reads slot 24.
-                        REV(I3) = Format(FormLoads.Loadd(11, I3, (I1 + 4)), "####.##")
+                        MonthText(M) = Format(FormLoads.Loadd(11, M, HR + 4), "####.##")
                     Next
-                    DataGridView5.Rows.Add(I1, REV(1), REV(2), REV(3), REV(4), REV(5), REV(6), REV(7), REV(8), REV(9), REV(10), REV(11), REV(12))
+                    DataGridView5.Rows.Add(HR, MonthText(1), MonthText(2), MonthText(3), MonthText(4), MonthText(5), MonthText(6), MonthText(7), MonthText(8), MonthText(9), MonthText(10), MonthText(11), MonthText(12))
                 Case 3
                     TabPage2.Text = "Array" : TabPage5.Text = "GPH" : TextBox5.Text = "GPH"
                     TabPage6.Text = "Volts" : TabPage7.Text = "Amps" : TabPage8.Text = "TDH-Ft" : TextBox2.Text = "THD in Ft"
-                    For I2 = 1 To 12
-                        REV(I2) = Format(Form1.Irrad(I2, I1, 4), "####.##")
+                    For M = 1 To 12
+                        MonthText(M) = Format(Form1.Irrad(M, HR, 4), "####.##")
                     Next
-                    DataGridView2.Rows.Add(I1, REV(1), REV(2), REV(3), REV(4), REV(5), REV(6), REV(7), REV(8), REV(9), REV(10), REV(11), REV(12))
-                    For I3 = 1 To 12
-                        REV(I3) = Format(Form1.PUMPED(4, I3, I1), "####.##")
+                    DataGridView2.Rows.Add(HR, MonthText(1), MonthText(2), MonthText(3), MonthText(4), MonthText(5), MonthText(6), MonthText(7), MonthText(8), MonthText(9), MonthText(10), MonthText(11), MonthText(12))
+                    For M = 1 To 12
+                        MonthText(M) = Format(Form1.PUMPED(4, M, HR), "####.##")
                     Next
-                    DataGridView5.Rows.Add(I1, REV(1), REV(2), REV(3), REV(4), REV(5), REV(6), REV(7), REV(8), REV(9), REV(10), REV(11), REV(12))
-                    For I4 = 1 To 12
+                    DataGridView5.Rows.Add(HR, MonthText(1), MonthText(2), MonthText(3), MonthText(4), MonthText(5), MonthText(6), MonthText(7), MonthText(8), MonthText(9), MonthText(10), MonthText(11), MonthText(12))
+                    For M = 1 To 12
                         ' The # placeholders do not limit the integer digits, so 123.456 still
                         ' shows as "123.46".
-                        REV(I4) = Format(Form1.PUMPED(5, I4, I1), "##.##")
+                        MonthText(M) = Format(Form1.PUMPED(5, M, HR), "##.##")
                     Next
-                    DataGridView6.Rows.Add(I1, REV(1), REV(2), REV(3), REV(4), REV(5), REV(6), REV(7), REV(8), REV(9), REV(10), REV(11), REV(12))
-                    For I5 = 1 To 12
-                        REV(I5) = Format(Form1.PUMPED(6, I5, I1), "##.##")
+                    DataGridView6.Rows.Add(HR, MonthText(1), MonthText(2), MonthText(3), MonthText(4), MonthText(5), MonthText(6), MonthText(7), MonthText(8), MonthText(9), MonthText(10), MonthText(11), MonthText(12))
+                    For M = 1 To 12
+                        MonthText(M) = Format(Form1.PUMPED(6, M, HR), "##.##")
                     Next
-                    DataGridView7.Rows.Add(I1, REV(1), REV(2), REV(3), REV(4), REV(5), REV(6), REV(7), REV(8), REV(9), REV(10), REV(11), REV(12))
-                    For I6 = 1 To 12
-                        REV(I6) = Format(Form1.PUMPED(3, I6, I1), "###.#")
+                    DataGridView7.Rows.Add(HR, MonthText(1), MonthText(2), MonthText(3), MonthText(4), MonthText(5), MonthText(6), MonthText(7), MonthText(8), MonthText(9), MonthText(10), MonthText(11), MonthText(12))
+                    For M = 1 To 12
+                        MonthText(M) = Format(Form1.PUMPED(3, M, HR), "###.#")
                     Next
-                    DataGridView8.Rows.Add(I1, REV(1), REV(2), REV(3), REV(4), REV(5), REV(6), REV(7), REV(8), REV(9), REV(10), REV(11), REV(12))
+                    DataGridView8.Rows.Add(HR, MonthText(1), MonthText(2), MonthText(3), MonthText(4), MonthText(5), MonthText(6), MonthText(7), MonthText(8), MonthText(9), MonthText(10), MonthText(11), MonthText(12))
                 ' For these types the values go into the grids unformatted, unlike types 1 and 3.
                 Case 4, 5
                     ' first insert array performance
-                    DataGridView2.Rows.Add(I1, Form1.Irrad(1, I1, 4), Form1.Irrad(2, I1, 4), Form1.Irrad(3, I1, 4), Form1.Irrad(4, I1, 4), Form1.Irrad(5, I1, 4), Form1.Irrad(6, I1, 4), Form1.Irrad(7, I1, 4), Form1.Irrad(8, I1, 4), Form1.Irrad(9, I1, 4), Form1.Irrad(10, I1, 4), Form1.Irrad(11, I1, 4), Form1.Irrad(12, I1, 4))
-                    DataGridView5.Rows.Add(I1, Form1.Irrad(1, I1, 6), Form1.Irrad(2, I1, 6), Form1.Irrad(3, I1, 6), Form1.Irrad(4, I1, 6), Form1.Irrad(5, I1, 6), Form1.Irrad(6, I1, 6), Form1.Irrad(7, I1, 6), Form1.Irrad(8, I1, 6), Form1.Irrad(9, I1, 6), Form1.Irrad(10, I1, 6), Form1.Irrad(11, I1, 6), Form1.Irrad(12, I1, 6))
-                    DataGridView6.Rows.Add(I1, Form1.Irrad(1, I1, 7), Form1.Irrad(2, I1, 7), Form1.Irrad(3, I1, 7), Form1.Irrad(4, I1, 7), Form1.Irrad(5, I1, 7), Form1.Irrad(6, I1, 7), Form1.Irrad(7, I1, 7), Form1.Irrad(8, I1, 7), Form1.Irrad(9, I1, 7), Form1.Irrad(10, I1, 7), Form1.Irrad(11, I1, 7), Form1.Irrad(12, I1, 7))
-                    DataGridView7.Rows.Add(I1, Form1.Irrad(1, I1, 8), Form1.Irrad(2, I1, 8), Form1.Irrad(3, I1, 8), Form1.Irrad(4, I1, 8), Form1.Irrad(5, I1, 8), Form1.Irrad(6, I1, 8), Form1.Irrad(7, I1, 8), Form1.Irrad(8, I1, 8), Form1.Irrad(9, I1, 8), Form1.Irrad(10, I1, 8), Form1.Irrad(11, I1, 8), Form1.Irrad(12, I1, 8))
-                    DataGridView8.Rows.Add(I1, Form1.Irrad(1, I1, 9), Form1.Irrad(2, I1, 9), Form1.Irrad(3, I1, 9), Form1.Irrad(4, I1, 9), Form1.Irrad(5, I1, 9), Form1.Irrad(6, I1, 9), Form1.Irrad(7, I1, 9), Form1.Irrad(8, I1, 9), Form1.Irrad(9, I1, 9), Form1.Irrad(10, I1, 9), Form1.Irrad(11, I1, 9), Form1.Irrad(12, I1, 9))
+                    DataGridView2.Rows.Add(HR, Form1.Irrad(1, HR, 4), Form1.Irrad(2, HR, 4), Form1.Irrad(3, HR, 4), Form1.Irrad(4, HR, 4), Form1.Irrad(5, HR, 4), Form1.Irrad(6, HR, 4), Form1.Irrad(7, HR, 4), Form1.Irrad(8, HR, 4), Form1.Irrad(9, HR, 4), Form1.Irrad(10, HR, 4), Form1.Irrad(11, HR, 4), Form1.Irrad(12, HR, 4))
+                    DataGridView5.Rows.Add(HR, Form1.Irrad(1, HR, 6), Form1.Irrad(2, HR, 6), Form1.Irrad(3, HR, 6), Form1.Irrad(4, HR, 6), Form1.Irrad(5, HR, 6), Form1.Irrad(6, HR, 6), Form1.Irrad(7, HR, 6), Form1.Irrad(8, HR, 6), Form1.Irrad(9, HR, 6), Form1.Irrad(10, HR, 6), Form1.Irrad(11, HR, 6), Form1.Irrad(12, HR, 6))
+                    DataGridView6.Rows.Add(HR, Form1.Irrad(1, HR, 7), Form1.Irrad(2, HR, 7), Form1.Irrad(3, HR, 7), Form1.Irrad(4, HR, 7), Form1.Irrad(5, HR, 7), Form1.Irrad(6, HR, 7), Form1.Irrad(7, HR, 7), Form1.Irrad(8, HR, 7), Form1.Irrad(9, HR, 7), Form1.Irrad(10, HR, 7), Form1.Irrad(11, HR, 7), Form1.Irrad(12, HR, 7))
+                    DataGridView7.Rows.Add(HR, Form1.Irrad(1, HR, 8), Form1.Irrad(2, HR, 8), Form1.Irrad(3, HR, 8), Form1.Irrad(4, HR, 8), Form1.Irrad(5, HR, 8), Form1.Irrad(6, HR, 8), Form1.Irrad(7, HR, 8), Form1.Irrad(8, HR, 8), Form1.Irrad(9, HR, 8), Form1.Irrad(10, HR, 8), Form1.Irrad(11, HR, 8), Form1.Irrad(12, HR, 8))
+                    DataGridView8.Rows.Add(HR, Form1.Irrad(1, HR, 9), Form1.Irrad(2, HR, 9), Form1.Irrad(3, HR, 9), Form1.Irrad(4, HR, 9), Form1.Irrad(5, HR, 9), Form1.Irrad(6, HR, 9), Form1.Irrad(7, HR, 9), Form1.Irrad(8, HR, 9), Form1.Irrad(9, HR, 9), Form1.Irrad(10, HR, 9), Form1.Irrad(11, HR, 9), Form1.Irrad(12, HR, 9))
             End Select
             ' Temperatures are stored in °C and converted only when the label reads exactly "°F";
             ' any other text shows them unconverted. For example, 25 °C * 1.8 + 32 = 77 °F.
             If Label1.Text = "°F" Then
-                DataGridView3.Rows.Add(I1, Form1.Irrad(1, I1, 2) * 1.8 + 32, Form1.Irrad(2, I1, 2) * 1.8 + 32, Form1.Irrad(3, I1, 2) * 1.8 + 32, Form1.Irrad(4, I1, 2) * 1.8 + 32, Form1.Irrad(5, I1, 2) * 1.8 + 32, Form1.Irrad(6, I1, 2) * 1.8 + 32, Form1.Irrad(7, I1, 2) * 1.8 + 32, Form1.Irrad(8, I1, 2) * 1.8 + 32, Form1.Irrad(9, I1, 2) * 1.8 + 32, Form1.Irrad(10, I1, 2) * 1.8 + 32, Form1.Irrad(11, I1, 2) * 1.8 + 32, Form1.Irrad(12, I1, 2) * 1.8 + 32)
-                DataGridView4.Rows.Add(I1, Form1.Irrad(1, I1, 5) * 1.8 + 32, Form1.Irrad(2, I1, 5) * 1.8 + 32, Form1.Irrad(3, I1, 5) * 1.8 + 32, Form1.Irrad(4, I1, 5) * 1.8 + 32, Form1.Irrad(5, I1, 5) * 1.8 + 32, Form1.Irrad(6, I1, 5) * 1.8 + 32, Form1.Irrad(7, I1, 5) * 1.8 + 32, Form1.Irrad(8, I1, 5) * 1.8 + 32, Form1.Irrad(9, I1, 5) * 1.8 + 32, Form1.Irrad(10, I1, 5) * 1.8 + 32, Form1.Irrad(11, I1, 5) * 1.8 + 32, Form1.Irrad(12, I1, 5) * 1.8 + 32)
+                DataGridView3.Rows.Add(HR, Form1.Irrad(1, HR, 2) * 1.8 + 32, Form1.Irrad(2, HR, 2) * 1.8 + 32, Form1.Irrad(3, HR, 2) * 1.8 + 32, Form1.Irrad(4, HR, 2) * 1.8 + 32, Form1.Irrad(5, HR, 2) * 1.8 + 32, Form1.Irrad(6, HR, 2) * 1.8 + 32, Form1.Irrad(7, HR, 2) * 1.8 + 32, Form1.Irrad(8, HR, 2) * 1.8 + 32, Form1.Irrad(9, HR, 2) * 1.8 + 32, Form1.Irrad(10, HR, 2) * 1.8 + 32, Form1.Irrad(11, HR, 2) * 1.8 + 32, Form1.Irrad(12, HR, 2) * 1.8 + 32)
+                DataGridView4.Rows.Add(HR, Form1.Irrad(1, HR, 5) * 1.8 + 32, Form1.Irrad(2, HR, 5) * 1.8 + 32, Form1.Irrad(3, HR, 5) * 1.8 + 32, Form1.Irrad(4, HR, 5) * 1.8 + 32, Form1.Irrad(5, HR, 5) * 1.8 + 32, Form1.Irrad(6, HR, 5) * 1.8 + 32, Form1.Irrad(7, HR, 5) * 1.8 + 32, Form1.Irrad(8, HR, 5) * 1.8 + 32, Form1.Irrad(9, HR, 5) * 1.8 + 32, Form1.Irrad(10, HR, 5) * 1.8 + 32, Form1.Irrad(11, HR, 5) * 1.8 + 32, Form1.Irrad(12, HR, 5) * 1.8 + 32)
             Else   ' °C
-                DataGridView3.Rows.Add(I1, Form1.Irrad(1, I1, 2), Form1.Irrad(2, I1, 2), Form1.Irrad(3, I1, 2), Form1.Irrad(4, I1, 2), Form1.Irrad(5, I1, 2), Form1.Irrad(6, I1, 2), Form1.Irrad(7, I1, 2), Form1.Irrad(8, I1, 2), Form1.Irrad(9, I1, 2), Form1.Irrad(10, I1, 2), Form1.Irrad(11, I1, 2), Form1.Irrad(12, I1, 2))
-                DataGridView4.Rows.Add(I1, Form1.Irrad(1, I1, 5), Form1.Irrad(2, I1, 5), Form1.Irrad(3, I1, 5), Form1.Irrad(4, I1, 5), Form1.Irrad(5, I1, 5), Form1.Irrad(6, I1, 5), Form1.Irrad(7, I1, 5), Form1.Irrad(8, I1, 5), Form1.Irrad(9, I1, 5), Form1.Irrad(10, I1, 5), Form1.Irrad(11, I1, 5), Form1.Irrad(12, I1, 5))
+                DataGridView3.Rows.Add(HR, Form1.Irrad(1, HR, 2), Form1.Irrad(2, HR, 2), Form1.Irrad(3, HR, 2), Form1.Irrad(4, HR, 2), Form1.Irrad(5, HR, 2), Form1.Irrad(6, HR, 2), Form1.Irrad(7, HR, 2), Form1.Irrad(8, HR, 2), Form1.Irrad(9, HR, 2), Form1.Irrad(10, HR, 2), Form1.Irrad(11, HR, 2), Form1.Irrad(12, HR, 2))
+                DataGridView4.Rows.Add(HR, Form1.Irrad(1, HR, 5), Form1.Irrad(2, HR, 5), Form1.Irrad(3, HR, 5), Form1.Irrad(4, HR, 5), Form1.Irrad(5, HR, 5), Form1.Irrad(6, HR, 5), Form1.Irrad(7, HR, 5), Form1.Irrad(8, HR, 5), Form1.Irrad(9, HR, 5), Form1.Irrad(10, HR, 5), Form1.Irrad(11, HR, 5), Form1.Irrad(12, HR, 5))
             End If
         Next
         ' This total row is added after the hourly rows for every system type. Hour slot 25 holds
