@@ -24,7 +24,7 @@ Public Class FormOpt
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim var(10) As String
+        Dim Row_Dollars(10) As String
         Label8.Text = "Calculating"
         Label8.Refresh()
         ' Slots 1 to 12 keep the monthly values; slot 0 keeps the azimuth.
@@ -62,9 +62,9 @@ Public Class FormOpt
                 Form1.ARRAYOUT()
                 ' Adding 0.5 before Int rounds half up, e.g. 12499 gives 12 and 12500 gives 13.
                 Values_vs_Orient(AZ_Count, Tilt_Count, 1) = Int(Form1.Irrad(0, 25, 9) / 1000 + 0.5)
-                ' var holds only the current tilt row's currency strings; each row overwrites
-                ' them.
-                var(AZ_Count) = Format(Form1.Util_Value(26, 0, 2), "C")
+                ' Row_Dollars holds only the current tilt row's currency strings; each row
+                ' overwrites them.
+                Row_Dollars(AZ_Count) = Format(Form1.Util_Value(26, 0, 2), "C")
                 Values_vs_Orient(AZ_Count, Tilt_Count, 2) = Form1.Util_Value(26, 0, 2)
 
                 ' Strict greater-than keeps the first cell found on ties; if no cell exceeds zero,
@@ -83,7 +83,7 @@ Public Class FormOpt
 
             Next
             DataGridView1.Rows.Add(Values_vs_Orient(Tilt_Count, 0, 3), Values_vs_Orient(1, Tilt_Count, 1), Values_vs_Orient(2, Tilt_Count, 1), Values_vs_Orient(3, Tilt_Count, 1), Values_vs_Orient(4, Tilt_Count, 1), Values_vs_Orient(5, Tilt_Count, 1), Values_vs_Orient(6, Tilt_Count, 1), Values_vs_Orient(7, Tilt_Count, 1), Values_vs_Orient(8, Tilt_Count, 1), Values_vs_Orient(9, Tilt_Count, 1), Values_vs_Orient(10, Tilt_Count, 1))
-            DataGridView2.Rows.Add(Values_vs_Orient(Tilt_Count, 0, 3), var(1), var(2), var(3), var(4), var(5), var(6), var(7), var(8), var(9), var(10))
+            DataGridView2.Rows.Add(Values_vs_Orient(Tilt_Count, 0, 3), Row_Dollars(1), Row_Dollars(2), Row_Dollars(3), Row_Dollars(4), Row_Dollars(5), Row_Dollars(6), Row_Dollars(7), Row_Dollars(8), Row_Dollars(9), Row_Dollars(10))
         Next
 
 
@@ -95,15 +95,15 @@ Public Class FormOpt
         Form1.METGEN()
         Form1.ARRAYOUT()
 
-        Dim yyy As Integer = Int(MaxVal(1, 2))
-        Dim xxx As Integer = Int(MaxVal(1, 1))
+        Dim Best_Row As Integer = MaxVal(1, 2)
+        Dim Best_Column As Integer = MaxVal(1, 1)
         ' Row 0 is the azimuth heading row and column 0 holds the tilt, so the counts index the
         ' grid directly.
-        DataGridView1.Rows(yyy).Cells(xxx).Style.BackColor = Color.LightGreen
+        DataGridView1.Rows(Best_Row).Cells(Best_Column).Style.BackColor = Color.LightGreen
 
-        yyy = Int(MaxVal(2, 2))
-        xxx = Int(MaxVal(2, 1))
-        DataGridView2.Rows(yyy).Cells(xxx).Style.BackColor = Color.LightGreen
+        Best_Row = MaxVal(2, 2)
+        Best_Column = MaxVal(2, 1)
+        DataGridView2.Rows(Best_Row).Cells(Best_Column).Style.BackColor = Color.LightGreen
         Label8.Text = "-"
     End Sub
 
