@@ -12,44 +12,35 @@ Partial Public Class FormPipe
     ''' </summary>
     Private Sub FormPipe_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '   lookup data
-        Dim AllPipeSizes(70) As String
         Dim PipeArray(20) As String
         Dim PipeArray1(20) As String
         Dim Jcount As Integer
-        Dim Icount As Integer, Ocount As Integer ' Counters
-        Dim Trade_Size As String
-        Dim PipeString As String
-        Dim CommaLocate As Integer
-        Dim CommaLast As Integer
-        Dim JCount2 As Integer
-        Dim currentRow, Part As String
-        Dim ErrorForReading As Integer
+        Dim Icount As Integer ' Counters
+        Dim Part As String
 
         'Get Pipe Size Data
-        Using reader4 As New Microsoft.VisualBasic.FileIO.TextFieldParser("PipeSizes.csv")
+        Using reader As New Microsoft.VisualBasic.FileIO.TextFieldParser("PipeSizes.csv")
             ' Read the CSV file
-            reader4.TextFieldType = Microsoft.VisualBasic.FileIO.FieldType.Delimited
+            reader.TextFieldType = Microsoft.VisualBasic.FileIO.FieldType.Delimited
             ' The path is relative to the working directory, and a missing file throws out of
             ' Load.
-            reader4.Delimiters = New String() {","}
+            reader.Delimiters = New String() {","}
             ' The first CSV line lands in row 0, which no grid shows.
             Icount = -1
-            While Not reader4.EndOfData
+            While Not reader.EndOfData
                 Try
                     ' If ReadFields throws, Icount is not advanced, so every later line moves up
                     ' one row and the fixed row numbers used below no longer match the file.
-                    PipeArray = reader4.ReadFields()
+                    PipeArray = reader.ReadFields()
                     Icount = Icount + 1
                     Jcount = 1
                     For Each Part In PipeArray
-                        AllPipeSizes(Jcount) = Part
-                        Pipes(Icount, Jcount) = AllPipeSizes(Jcount)
+                        Pipes(Icount, Jcount) = Part
                         Jcount = Jcount + 1
                     Next
                 Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
                     MsgBox("Line " & ex.Message & " is invalid.  Skipping")
                 End Try
-                ErrorForReading = 0
             End While
         End Using
 
@@ -65,7 +56,7 @@ Partial Public Class FormPipe
         DataGridView4.Rows.Add(Pipes(Jcount, 1), Pipes(Jcount, 2), Pipes(Jcount, 3), Pipes(Jcount, 4), Pipes(Jcount, 5), Pipes(Jcount, 6), Pipes(Jcount, 7), Pipes(Jcount, 8), Pipes(Jcount, 9), Pipes(Jcount, 10))
         For Jcount = 2 To 20
             Select Case FormPump_DC.Metric
-                Case 0 '   Englsh Units
+                Case 0 '   English Units
                     DataGridView1.Rows.Add(Pipes(Jcount, 1), Pipes(Jcount, 2), Pipes(Jcount, 3), Pipes(Jcount, 4), Pipes(Jcount, 5), Pipes(Jcount, 6), Pipes(Jcount, 7), Pipes(Jcount, 8), Pipes(Jcount, 9), Pipes(Jcount, 10))
                     DataGridView4.Rows.Add(Pipes(Jcount, 1), Pipes(Jcount, 2), Pipes(Jcount, 3), Pipes(Jcount, 4), Pipes(Jcount, 5), Pipes(Jcount, 6), Pipes(Jcount, 7), Pipes(Jcount, 8), Pipes(Jcount, 9), Pipes(Jcount, 10))
                 Case 1  '  Metric Units
@@ -104,7 +95,6 @@ Partial Public Class FormPipe
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        Dim Trade_Size As String
         Dim Jcount As Integer, Icount As Integer
         Dim PipeArray1(10) As String
         Dim iRows As Integer, iColumns As Integer
@@ -123,7 +113,7 @@ Partial Public Class FormPipe
         DataGridView1.Rows.Add(Pipes(Jcount, 1), Pipes(Jcount, 2), Pipes(Jcount, 3), Pipes(Jcount, 4), Pipes(Jcount, 5), Pipes(Jcount, 6), Pipes(Jcount, 7), Pipes(Jcount, 8), Pipes(Jcount, 9), Pipes(Jcount, 10))
         For Jcount = 2 To 20
             Select Case FormPump_DC.Metric
-                Case 0 '   Englsh Units
+                Case 0 '   English Units
                     DataGridView1.Rows.Add(Pipes(Jcount, 1), Pipes(Jcount, 2), Pipes(Jcount, 3), Pipes(Jcount, 4), Pipes(Jcount, 5), Pipes(Jcount, 6), Pipes(Jcount, 7), Pipes(Jcount, 8), Pipes(Jcount, 9), Pipes(Jcount, 10))
                 Case 1  '  Metric Units
                     For Icount = 2 To 10
@@ -149,7 +139,6 @@ Partial Public Class FormPipe
 
     Private Sub DataGridView4_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView4.CellContentClick
         Dim iRows As Integer, iColumns As Integer
-        Dim Trade_Size As String
         Dim Jcount As Integer, Icount As Integer
         Dim PipeArray1(10) As String
 
@@ -186,14 +175,10 @@ Partial Public Class FormPipe
     End Sub
 
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
-        Dim iRows As Integer, iColumns As Integer
-        Dim Trade_Size As String
-        Dim Jcount As Integer, Icount As Integer
-        Dim PipeArray1(10) As String
+        Dim iRows As Integer
 
         ' Grid row 0 shows Pipes row 21, so the offset is 21.
         iRows = e.RowIndex + 21
-        iColumns = e.ColumnIndex + 1
 
         If iRows = 21 Then Exit Sub
         ' A click on either cell picks the whole row, so both cells get highlighted after the
@@ -217,13 +202,9 @@ Partial Public Class FormPipe
     End Sub
 
     Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
-        Dim iRows As Integer, iColumns As Integer
-        Dim Trade_Size As String
-        Dim Jcount As Integer, Icount As Integer
-        Dim PipeArray1(10) As String
+        Dim iRows As Integer
 
         iRows = e.RowIndex + 21
-        iColumns = e.ColumnIndex + 1
 
         If iRows = 21 Then Exit Sub
         DataGridView3.Rows.Clear()
