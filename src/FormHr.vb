@@ -1,8 +1,6 @@
 Partial Public Class FormHr
     Inherits System.Windows.Forms.Form
 
-    Public Shared TypeSystem1 As Integer
-
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
@@ -40,9 +38,8 @@ Partial Public Class FormHr
         ' is the hour number.
         For HR = 4 To 20
             DataGridView1.Rows.Add(HR, Form1.Irrad(1, HR, 1), Form1.Irrad(2, HR, 1), Form1.Irrad(3, HR, 1), Form1.Irrad(4, HR, 1), Form1.Irrad(5, HR, 1), Form1.Irrad(6, HR, 1), Form1.Irrad(7, HR, 1), Form1.Irrad(8, HR, 1), Form1.Irrad(9, HR, 1), Form1.Irrad(10, HR, 1), Form1.Irrad(11, HR, 1), Form1.Irrad(12, HR, 1))
-            ' The switch reads Form1.TypeSystem1, not the shared TypeSystem1 on this form. Any
-            ' value other than 1, 3, 4 or 5 adds no rows to grids 2 and 5–7, and the tab captions
-            ' stay as they were.
+            ' A system type other than 1, 3, 4 or 5 adds no rows to grids 2 and 5–7, and the tab
+            ' captions stay as they were.
             Select Case Form1.TypeSystem1
                 Case 1
                     TabPage2.Text = "Array" : TextBox1.Text = "Amps" : Label6.Text = ""

@@ -13,7 +13,6 @@ Public Class FormLoads
     Dim sunrise_set(12, 6)
     Dim DAY_HR(12, 3)
     Dim N_DARK(12, 15) As Single, NIGHT(12, 29) As Single, DAY(12) As Single
-    Public Shared Irrad(12, 25, 9) As Single
     ''' <summary>
     ''' Loadd(load, month, n) holds n = 1 hours/day, 2 watt-hours/day, 3 amp-hours/day, and 5 to 28
     ''' amps for clock hours 1 to 24. Month 13 holds the entered values: 1 hours, 2 watts, 3 amps, 4
@@ -26,7 +25,6 @@ Public Class FormLoads
     ''' means the monthly hours come from DataGridView20.
     ''' </summary>
     Public Shared LoadName(20, 3) As String
-    Public Shared Modul(20) As Single
     ''' <summary>
     ''' This is set to 1 while code changes controls, so their change handlers exit at once instead
     ''' of recomputing watts, amps or the hours grid.
@@ -37,7 +35,6 @@ Public Class FormLoads
     Dim RowClick As String
     Dim selectedIndex(10) As Integer
     Dim selectedItem(10, 2)
-    Public Shared FACT14 As Single
 
     Private Sub FormLoads_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LOADMISC(1) = 0
