@@ -557,19 +557,19 @@ Public Class FormLoads
         Button3.Hide()
         Button4.Hide()
         TextBox10.Hide()
-        Dim YY As Integer, N As Integer
-        YY = Val(RowClick)
+        Dim K As Integer, N As Integer
+        K = Val(RowClick)
         If Debugger.IsAttached Then Debugger.Break()
-        LoadName(YY, 1) = ""
-        LoadName(YY, 2) = ""
-        LoadName(YY, 3) = ""
-        Loadd(YY, 13, 3) = 0
-        Loadd(YY, 13, 2) = 0
-        Loadd(YY, 13, 1) = 0
-        Loadd(YY, 13, 4) = 0
+        LoadName(K, 1) = ""
+        LoadName(K, 2) = ""
+        LoadName(K, 3) = ""
+        Loadd(K, 13, 3) = 0
+        Loadd(K, 13, 2) = 0
+        Loadd(K, 13, 1) = 0
+        Loadd(K, 13, 4) = 0
         ' Later loads shift down one slot. Only the inputs and monthly hours move, because
         ' updateDataGridView1 rebuilds the rest.
-        For N = YY To LOADMISC(1) - 1
+        For N = K To LOADMISC(1) - 1
             LoadName(N, 1) = LoadName(N + 1, 1)
             LoadName(N, 2) = LoadName(N + 1, 2)
             LoadName(N, 3) = LoadName(N + 1, 3)
